@@ -65,6 +65,26 @@ Partial Public Class Form3
     End Sub
 
     ''' <summary>
+    ''' Fills the base table with every row of the item table; REPLACE passes over rows a former
+    ''' run already copied.
+    ''' </summary>
+    Private Sub insertitemstobasetable_Click(sender As Object, e As EventArgs) Handles insertitemstobasetable.Click
+        Form_Activate()
+        Dim dbConnection As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = none; database=" & Form2.databasename.Text & ""
+        conn = New MySqlConnection
+        conn.ConnectionString = dbConnection
+        Dim MySQL_Command As String = "REPLACE INTO " & CopyTableFrom.Text & " SELECT * FROM " & item_templateofficial.Text & ";"
+        Try
+            conn.Open()
+            COMMAND = New MySqlCommand(MySQL_Command, conn)
+            reader = COMMAND.ExecuteReader
+            conn.Close()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Starts the whole chain: logging table, then work table, then base table, then item insert.
     ''' </summary>
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
