@@ -242,7 +242,7 @@ Partial Class Form1
         Me.MaximizeBox = False
         Me.Name = "Form1"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Full SET Maker"
+        Me.Text = "Item SET Maker"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
