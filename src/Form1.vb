@@ -32,15 +32,15 @@ Public Class Form1
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         conn = New MySqlConnection
-        Dim ConnectionString As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = none; database=" & Form2.databasename.Text & ""
+        Dim ConnectionString As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & ""
         conn.ConnectionString = ConnectionString
         Dim offset As Long
 
         Try
-            conn.OpenAsync()
+            conn.Open()
             command = New MySqlCommand("SELECT MAX(entry)+1 FROM " & Form3.item_templateofficial.Text & ";", conn)
             MinEntrytest.Text = command.ExecuteScalar()
-            conn.CloseAsync()
+            conn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
             GoTo StoppingPoint
@@ -48,13 +48,13 @@ Public Class Form1
 
         ' The offset moves the lowest chosen entry to MinEntrytest; the others keep their spacing.
         Try
-            conn.OpenAsync()
+            conn.Open()
             command = New MySqlCommand("SELECT MIN(entry), MAX(entry) FROM " & Form3.WorkTableName.Text & ";", conn)
             reader = command.ExecuteReader()
             reader.Read()
             offset = MinEntrytest.Text - reader.GetInt64(0)
             EndEntryForForm.Text = reader.GetInt64(1) + offset
-            conn.CloseAsync()
+            conn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
             GoTo StoppingPoint
@@ -62,7 +62,7 @@ Public Class Form1
 
         ' The new description replaces the 'A1Z9' mark that Form6 gave every row.
         Try
-            conn.OpenAsync()
+            conn.Open()
             command = New MySqlCommand("UPDATE " & Form3.WorkTableName.Text & " SET entry = entry + @offset, name = REPLACE(name, @oldname, @newname), ItemLevel = @itemlevel, RequiredLevel = @requiredlevel, description = @description;", conn)
             command.Parameters.AddWithValue("@offset", offset)
             command.Parameters.AddWithValue("@oldname", OldMainSetName.Text)
@@ -71,7 +71,7 @@ Public Class Form1
             command.Parameters.AddWithValue("@requiredlevel", RequiredLevelForItems.Text)
             command.Parameters.AddWithValue("@description", NewSetDescription.Text)
             command.ExecuteNonQuery()
-            conn.CloseAsync()
+            conn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
             GoTo StoppingPoint
@@ -79,10 +79,10 @@ Public Class Form1
 
         ' Form3 made the work table with the item table's columns, so the rows copy across whole.
         Try
-            conn.OpenAsync()
+            conn.Open()
             command = New MySqlCommand("INSERT INTO " & Form3.item_templateofficial.Text & " SELECT * FROM " & Form3.WorkTableName.Text & ";", conn)
             command.ExecuteNonQuery()
-            conn.CloseAsync()
+            conn.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
             GoTo StoppingPoint
@@ -90,7 +90,7 @@ Public Class Form1
 
         Dim sqlToRemove As String = "DELETE FROM " + Form3.item_templateofficial.Text + " WHERE entry BETWEEN '" + MySqlHelper.EscapeString(MinEntrytest.Text) + "' AND '" + MySqlHelper.EscapeString(EndEntryForForm.Text) + "';"
         Try
-            conn.OpenAsync()
+            conn.Open()
             command = New MySqlCommand("INSERT INTO " + Form3.LoggingTable.Text + " (Type, ItemStartID, ItemEndID, ItemsName, ItemsLevel, ItemsDescription, SqlToRemove, DateCreated, Comment) VALUES ('1', @itemstartid, @itemendid, @itemsname, @itemslevel, @itemsdescription, @sqltoremove, @datecreated, @comment);", conn)
             command.Parameters.AddWithValue("@itemstartid", MinEntrytest.Text)
             command.Parameters.AddWithValue("@itemendid", EndEntryForForm.Text)
@@ -106,6 +106,6 @@ Public Class Form1
         End Try
 
 StoppingPoint:
-        conn.CloseAsync()
+        conn.Close()
     End Sub
 End Class

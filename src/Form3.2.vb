@@ -9,7 +9,7 @@ Partial Public Class Form3
     ''' </summary>
     Private Sub TrinityItemTempTable_Click(sender As Object, e As EventArgs) Handles TrinityItemTempTable.Click
         Form_Activate()
-        Dim dbConnection As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = none; database=" & Form2.databasename.Text & ""
+        Dim dbConnection As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & ""
         conn = New MySqlConnection
         conn.ConnectionString = dbConnection
         ' WHERE 1=2 matches no rows, so only the column layout of the template is copied.
@@ -25,6 +25,7 @@ Partial Public Class Form3
             reader = COMMAND.ExecuteReader
             conn.Close()
         Catch ex As Exception
+            conn.Close()
         End Try
         Try
             conn.Open()
@@ -32,6 +33,7 @@ Partial Public Class Form3
             reader = COMMAND.ExecuteReader
             conn.Close()
         Catch ex As Exception
+            conn.Close()
         End Try
 
         ' Runs even if both statements failed.
@@ -40,7 +42,7 @@ Partial Public Class Form3
 
     Private Sub Custom_basefullsetcreatortable_Click(sender As Object, e As EventArgs) Handles Custom_basefullsetcreatortable.Click
         Form_Activate()
-        Dim dbConnection As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = none; database=" & Form2.databasename.Text & ""
+        Dim dbConnection As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & ""
         conn = New MySqlConnection
         conn.ConnectionString = dbConnection
         Dim MySQL_Command As String = "CREATE TABLE " & CopyTableFrom.Text & " AS SELECT * FROM " & item_templateofficial.Text & " WHERE 1=2;"
@@ -51,6 +53,7 @@ Partial Public Class Form3
             reader = COMMAND.ExecuteReader
             conn.Close()
         Catch ex As Exception
+            conn.Close()
         End Try
         Try
             conn.Open()
@@ -58,6 +61,7 @@ Partial Public Class Form3
             reader = COMMAND.ExecuteReader
             conn.Close()
         Catch ex As Exception
+            conn.Close()
         End Try
 
         insertitemstobasetable_Click(sender, e)
@@ -70,7 +74,7 @@ Partial Public Class Form3
     ''' </summary>
     Private Sub insertitemstobasetable_Click(sender As Object, e As EventArgs) Handles insertitemstobasetable.Click
         Form_Activate()
-        Dim dbConnection As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = none; database=" & Form2.databasename.Text & ""
+        Dim dbConnection As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & ""
         conn = New MySqlConnection
         conn.ConnectionString = dbConnection
         Dim MySQL_Command As String = "REPLACE INTO " & CopyTableFrom.Text & " SELECT * FROM " & item_templateofficial.Text & ";"
@@ -81,6 +85,7 @@ Partial Public Class Form3
             conn.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            conn.Close()
         End Try
     End Sub
 
@@ -94,11 +99,11 @@ Partial Public Class Form3
 
     Private Sub custom_removertable_Click(sender As Object, e As EventArgs) Handles custom_removertable.Click
         Form_Activate()
-        Dim dbConnection As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = none; database=" & Form2.databasename.Text & ""
+        Dim dbConnection As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & ""
         conn = New MySqlConnection
         conn.ConnectionString = dbConnection
         Try
-            conn.OpenAsync()
+            conn.Open()
             Dim sql As String = "CREATE TABLE `" & LoggingTable.Text & "` (
   `ID` int(255) NOT NULL AUTO_INCREMENT,
   `Type` int(11) DEFAULT '0',
@@ -119,7 +124,7 @@ Partial Public Class Form3
 
             createCommand.ExecuteNonQuery()
             createCommand.Dispose()
-            conn.CloseAsync()
+            conn.Close()
             Loggingtablen.ForeColor = Color.Lime
             ExistsTablesLog.ForeColor = Color.DodgerBlue
             ExistsTablesLog.Text = LoggingTable.Text + "Table Created!"
@@ -127,7 +132,7 @@ Partial Public Class Form3
             ' MySQL's message is shown as-is; the check below depends on its exact wording for an
             ' existing table.
             ExistsTablesLog.Text = ex.Message
-            conn.CloseAsync()
+            conn.Close()
         End Try
         ' An already existing logging table counts as ready, so its label turns green just as on
         ' creation.

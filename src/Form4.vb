@@ -21,7 +21,7 @@ Public Class Form4
     Private Sub Form4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         conn = New MySqlConnection
-        conn.ConnectionString = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = none; database=" & Form2.databasename.Text & ""
+        conn.ConnectionString = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & ""
 
         fullsetstart.Text = Form1.MinEntrytest.Text
         fullsetend.Text = Form1.EndEntryForForm.Text
@@ -38,7 +38,7 @@ Public Class Form4
         Dim sqlToExecute3 = "SELECT MAX(entry)+3 FROM " + Form3.Creature_template.Text + ";"
         Dim sqlToExecute4 = "SELECT MAX(entry)+4 FROM " + Form3.Creature_template.Text + ";"
         Try
-            conn.OpenAsync()
+            conn.Open()
             Dim myCommand As New MySqlCommand(sqlToExecute, conn)
             Dim MyReader As MySqlDataReader
             MyReader = myCommand.ExecuteReader()
@@ -52,9 +52,9 @@ Public Class Form4
             ' On a failed lookup the remaining lookups are skipped and the connection is closed.
             GoTo CloseConnection
         End Try
-        conn.CloseAsync()
+        conn.Close()
         Try
-            conn.OpenAsync()
+            conn.Open()
             Dim myCommand2 As New MySqlCommand(sqlToExecute2, conn)
             Dim MyReader2 As MySqlDataReader
             MyReader2 = myCommand2.ExecuteReader()
@@ -65,9 +65,9 @@ Public Class Form4
             MessageBox.Show(ex.Message)
             GoTo CloseConnection
         End Try
-        conn.CloseAsync()
+        conn.Close()
         Try
-            conn.OpenAsync()
+            conn.Open()
             Dim myCommand3 As New MySqlCommand(sqlToExecute3, conn)
             Dim MyReader3 As MySqlDataReader
             MyReader3 = myCommand3.ExecuteReader()
@@ -78,9 +78,9 @@ Public Class Form4
             MessageBox.Show(ex.Message)
             GoTo CloseConnection
         End Try
-        conn.CloseAsync()
+        conn.Close()
         Try
-            conn.OpenAsync()
+            conn.Open()
             Dim myCommand4 As New MySqlCommand(sqlToExecute4, conn)
             Dim MyReader4 As MySqlDataReader
             MyReader4 = myCommand4.ExecuteReader()
@@ -91,7 +91,7 @@ Public Class Form4
             MessageBox.Show(ex.Message)
         End Try
 CloseConnection:
-        conn.CloseAsync()
+        conn.Close()
     End Sub
 
     Private Sub BuildVendors_Click(sender As Object, e As EventArgs) Handles BuildVendors.Click
@@ -107,9 +107,14 @@ CloseConnection:
         Dim entries() As String = {entryset.Text, entryoffset.Text, entryweapons.Text, entryaccessofries.Text}
         Dim index As Integer = 0
 
-        Using con As New MySqlConnection("server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = none; database=" & Form2.databasename.Text & "")
+        Using con As New MySqlConnection("server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & "")
             Using cmd As New MySqlCommand() With {.CommandType = CommandType.Text, .Connection = con}
-                con.OpenAsync()
+                Try
+                    con.Open()
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message)
+                    GoTo ExitFor
+                End Try
                 For Each sq As String In cmds
                     ' The maximum is set to the character count of the statement, and the inner
                     ' loop fills the bar before the statement runs. The bar does not track
@@ -134,9 +139,9 @@ CloseConnection:
         End Using
         ' Closes the connection left from loading and builds a new one from the current Form2
         ' settings for the inserts below.
-        conn.CloseAsync()
+        conn.Close()
         conn = New MySqlConnection
-        conn.ConnectionString = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = none; database=" & Form2.databasename.Text & ""
+        conn.ConnectionString = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & ""
 
         ' Faction and npcflag are fixed literals shared by all four vendors. Only the model, name
         ' and scale differ per vendor. Subname, minlevel and maxlevel come from shared boxes.
@@ -154,7 +159,7 @@ CloseConnection:
             Next
         Next
         Try
-            conn.OpenAsync()
+            conn.Open()
             command = New MySqlCommand(sql4, conn)
             command.Parameters.AddWithValue("@entry", entryset.Text)
             command.Parameters.AddWithValue("@modelid1", MorphSet.Text)
@@ -170,7 +175,7 @@ CloseConnection:
             ' inserted by then have no undo entry in the log table.
             GoTo ExitFor
         End Try
-        conn.CloseAsync()
+        conn.Close()
 
         For Each sq As String In sql5
             ProgressBar1.Maximum = (sq.Count())
@@ -179,7 +184,7 @@ CloseConnection:
             Next
         Next
         Try
-            conn.OpenAsync()
+            conn.Open()
             command = New MySqlCommand(sql5, conn)
             command.Parameters.AddWithValue("@entry", entryoffset.Text)
             command.Parameters.AddWithValue("@modelid1", MorphOffSet.Text)
@@ -193,7 +198,7 @@ CloseConnection:
             MsgBox(ex.Message)
             GoTo ExitFor
         End Try
-        conn.CloseAsync()
+        conn.Close()
 
         For Each sq As String In sql6
             ProgressBar1.Maximum = (sq.Count())
@@ -202,7 +207,7 @@ CloseConnection:
             Next
         Next
         Try
-            conn.OpenAsync()
+            conn.Open()
             command = New MySqlCommand(sql6, conn)
             command.Parameters.AddWithValue("@entry", entryweapons.Text)
             command.Parameters.AddWithValue("@modelid1", MorphWeapons.Text)
@@ -216,7 +221,7 @@ CloseConnection:
             MsgBox(ex.Message)
             GoTo ExitFor
         End Try
-        conn.CloseAsync()
+        conn.Close()
 
         For Each sq As String In sql7
             ProgressBar1.Maximum = (sq.Count())
@@ -225,7 +230,7 @@ CloseConnection:
             Next
         Next
         Try
-            conn.OpenAsync()
+            conn.Open()
             command = New MySqlCommand(sql7, conn)
             command.Parameters.AddWithValue("@entry", entryaccessofries.Text)
             command.Parameters.AddWithValue("@modelid1", MorphAccessories.Text)
@@ -239,7 +244,7 @@ CloseConnection:
             MsgBox(ex.Message)
             GoTo ExitFor
         End Try
-        conn.CloseAsync()
+        conn.Close()
 
 
         Dim date1 As String
@@ -266,7 +271,7 @@ CloseConnection:
         sqllogQuery10 = "INSERT INTO " + Form3.LoggingTable.Text + " (Type, VendorID, VendorName, SqlToRemove, DateCreated, Comment) VALUES ('2', @vendorid, @vendorname, @sqltoremove, @datecreated, @comment);"
         sqllogQuery11 = "INSERT INTO " + Form3.LoggingTable.Text + " (Type, VendorID, VendorName, SqlToRemove, DateCreated, Comment) VALUES ('2', @vendorid, @vendorname, @sqltoremove, @datecreated, @comment);"
         Try
-            conn.OpenAsync()
+            conn.Open()
             Dim command8 As New MySqlCommand(sqllogQuery8, conn)
             command8.Parameters.AddWithValue("@vendorid", entryset.Text)
             command8.Parameters.AddWithValue("@vendorname", nameset.Text)
@@ -279,9 +284,9 @@ CloseConnection:
             MessageBox.Show(myException.Message)
             GoTo ExitFor
         End Try
-        conn.CloseAsync()
+        conn.Close()
         Try
-            conn.OpenAsync()
+            conn.Open()
             Dim command9 As New MySqlCommand(sqllogQuery9, conn)
             command9.Parameters.AddWithValue("@vendorid", entryoffset.Text)
             command9.Parameters.AddWithValue("@vendorname", nameoffset.Text)
@@ -294,9 +299,9 @@ CloseConnection:
             MessageBox.Show(myException.Message)
             GoTo ExitFor
         End Try
-        conn.CloseAsync()
+        conn.Close()
         Try
-            conn.OpenAsync()
+            conn.Open()
             Dim command10 As New MySqlCommand(sqllogQuery10, conn)
             command10.Parameters.AddWithValue("@vendorid", entryweapons.Text)
             command10.Parameters.AddWithValue("@vendorname", nameweapons.Text)
@@ -309,9 +314,9 @@ CloseConnection:
             MessageBox.Show(myException.Message)
             GoTo ExitFor
         End Try
-        conn.CloseAsync()
+        conn.Close()
         Try
-            conn.OpenAsync()
+            conn.Open()
             Dim command11 As New MySqlCommand(sqllogQuery11, conn)
             command11.Parameters.AddWithValue("@vendorid", entryaccessofries.Text)
             command11.Parameters.AddWithValue("@vendorname", nameaccessories.Text)
@@ -325,7 +330,7 @@ CloseConnection:
             MessageBox.Show(myException.Message)
         End Try
 ExitFor:
-        conn.CloseAsync()
+        conn.Close()
     End Sub
 
     ''' <summary>
@@ -337,7 +342,7 @@ ExitFor:
         conn = New MySqlConnection
         ' The connection is rebuilt on every click, so edits to the Form2 settings take effect
         ' without reopening this form.
-        conn.ConnectionString = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = none; database=" & Form2.databasename.Text & ""
+        conn.ConnectionString = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & ""
 
         Dim sql8 As String
         Dim sql9 As String
@@ -367,7 +372,7 @@ ExitFor:
             Next
         Next
         Try
-            conn.OpenAsync()
+            conn.Open()
             command = New MySqlCommand(sql8, conn)
             command.Parameters.AddWithValue("@entry", entryset.Text)
             command.Parameters.AddWithValue("@extendedcost", ExtendedCOSTSET.Text)
@@ -382,7 +387,7 @@ ExitFor:
             ' A failed insert skips the remaining vendors and all log rows.
             GoTo CloseConnection
         End Try
-        conn.CloseAsync()
+        conn.Close()
 
         For Each sq As String In sql9
             ProgressBar1.Maximum = (sq.Count())
@@ -391,7 +396,7 @@ ExitFor:
             Next
         Next
         Try
-            conn.OpenAsync()
+            conn.Open()
             command = New MySqlCommand(sql9, conn)
             command.Parameters.AddWithValue("@entry", entryoffset.Text)
             command.Parameters.AddWithValue("@extendedcost", ExtendedCostOffSet.Text)
@@ -403,7 +408,7 @@ ExitFor:
             MsgBox(ex.Message)
             GoTo CloseConnection
         End Try
-        conn.CloseAsync()
+        conn.Close()
 
         For Each sq As String In sql10
             ProgressBar1.Maximum = (sq.Count())
@@ -412,7 +417,7 @@ ExitFor:
             Next
         Next
         Try
-            conn.OpenAsync()
+            conn.Open()
             command = New MySqlCommand(sql10, conn)
             command.Parameters.AddWithValue("@entry", entryweapons.Text)
             command.Parameters.AddWithValue("@extendedcost", ExtendedCostWeapons.Text)
@@ -424,7 +429,7 @@ ExitFor:
             MsgBox(ex.Message)
             GoTo CloseConnection
         End Try
-        conn.CloseAsync()
+        conn.Close()
 
 
         For Each sq As String In sql11
@@ -434,7 +439,7 @@ ExitFor:
             Next
         Next
         Try
-            conn.OpenAsync()
+            conn.Open()
             command = New MySqlCommand(sql11, conn)
             command.Parameters.AddWithValue("@entry", entryaccessofries.Text)
             command.Parameters.AddWithValue("@extendedcost", ExtendedCostAccessories.Text)
@@ -447,7 +452,7 @@ ExitFor:
             GoTo CloseConnection
 
         End Try
-        conn.CloseAsync()
+        conn.Close()
 
 
         Dim date1 As String
@@ -471,7 +476,7 @@ ExitFor:
         sqllogQuery2 = "INSERT INTO " + Form3.LoggingTable.Text + " (Type, VendorIDSellingItems, VendorNameSellingItems, SqlToRemove, DateCreated, Comment) VALUES ('3', @vendorid, @vendorname, @sqltoremove, @datecreated, @comment);"
         sqllogQuery3 = "INSERT INTO " + Form3.LoggingTable.Text + " (Type, VendorIDSellingItems, VendorNameSellingItems, SqlToRemove, DateCreated, Comment) VALUES ('3', @vendorid, @vendorname, @sqltoremove, @datecreated, @comment);"
         Try
-            conn.OpenAsync()
+            conn.Open()
             Dim command As New MySqlCommand(sqllogQuery, conn)
             command.Parameters.AddWithValue("@vendorid", entryset.Text)
             command.Parameters.AddWithValue("@vendorname", nameset.Text)
@@ -488,9 +493,9 @@ ExitFor:
             ' inserted above stay in place.
             GoTo CloseConnection
         End Try
-        conn.CloseAsync()
+        conn.Close()
         Try
-            conn.OpenAsync()
+            conn.Open()
             Dim command1 As New MySqlCommand(sqllogQuery1, conn)
             command1.Parameters.AddWithValue("@vendorid", entryoffset.Text)
             command1.Parameters.AddWithValue("@vendorname", nameoffset.Text)
@@ -503,9 +508,9 @@ ExitFor:
             MessageBox.Show(myException.Message)
             GoTo CloseConnection
         End Try
-        conn.CloseAsync()
+        conn.Close()
         Try
-            conn.OpenAsync()
+            conn.Open()
             Dim command2 As New MySqlCommand(sqllogQuery2, conn)
             command2.Parameters.AddWithValue("@vendorid", entryweapons.Text)
             command2.Parameters.AddWithValue("@vendorname", nameweapons.Text)
@@ -518,9 +523,9 @@ ExitFor:
             MessageBox.Show(myException.Message)
             GoTo CloseConnection
         End Try
-        conn.CloseAsync()
+        conn.Close()
         Try
-            conn.OpenAsync()
+            conn.Open()
             Dim command3 As New MySqlCommand(sqllogQuery3, conn)
             command3.Parameters.AddWithValue("@vendorid", entryaccessofries.Text)
             command3.Parameters.AddWithValue("@vendorname", nameaccessories.Text)
@@ -533,6 +538,6 @@ ExitFor:
             MessageBox.Show(myException.Message)
         End Try
 CloseConnection:
-        conn.CloseAsync()
+        conn.Close()
     End Sub
 End Class

@@ -16,7 +16,7 @@ Public Class Form5
         Dim adapter As MySqlDataAdapter
         adapter = New MySqlDataAdapter
         Dim connstr As String
-        connstr = "server=" + Form2.hostname.Text + ";Port=" + Form2.portid.Text + "; user id=" + Form2.hostuser.Text + "; password=" + Form2.ascentpass.Text + ";SslMode = none; database=" + Form2.databasename.Text + ""
+        connstr = "server=" + Form2.hostname.Text + ";Port=" + Form2.portid.Text + "; user id=" + Form2.hostuser.Text + "; password=" + Form2.ascentpass.Text + ";SslMode = Preferred; database=" + Form2.databasename.Text + ""
         Dim myconn As MySqlConnection
         myconn = New MySqlConnection(connstr)
         queryresult = "SELECT ID, DateCreated, ItemStartID, ItemEndID, ItemsName, ItemsLevel, ItemsDescription, Comment FROM " + Form3.LoggingTable.Text + " where type = 1 ORDER BY DateCreated;"
@@ -27,7 +27,7 @@ Public Class Form5
             DataGridView1.DataSource = sdtbl
         Catch ex As Exception
             Statusford.Text = ex.Message
-            myconn.CloseAsync()
+            myconn.Close()
             GoTo ResizeGrids
         End Try
         'showing vendors logged
@@ -39,7 +39,7 @@ Public Class Form5
             DataGridView2.DataSource = sdtbl2
         Catch ex As Exception
             Statusford.Text = ex.Message
-            myconn.CloseAsync()
+            myconn.Close()
             GoTo ResizeGrids
         End Try
         'showing items in vendors logged
@@ -51,16 +51,16 @@ Public Class Form5
             DataGridView3.DataSource = sdtbl3
         Catch ex As Exception
             Statusford.Text = ex.Message
-            myconn.CloseAsync()
+            myconn.Close()
             GoTo ResizeGrids
         End Try
         'To get IDs to remove SET id
         conn = New MySqlConnection
-        conn.ConnectionString = "server=" + Form2.hostname.Text + ";Port=" + Form2.portid.Text + "; user id=" + Form2.hostuser.Text + "; password=" + Form2.ascentpass.Text + ";SslMode = none; database=" + Form2.databasename.Text + ""
+        conn.ConnectionString = "server=" + Form2.hostname.Text + ";Port=" + Form2.portid.Text + "; user id=" + Form2.hostuser.Text + "; password=" + Form2.ascentpass.Text + ";SslMode = Preferred; database=" + Form2.databasename.Text + ""
         Dim Query As String
         Query = "SELECT * FROM " + Form3.LoggingTable.Text + " ORDER By ID;"
         Try
-            conn.OpenAsync()
+            conn.Open()
             command = New MySqlCommand(Query, conn)
             reader = command.ExecuteReader
             While reader.Read
@@ -69,10 +69,10 @@ Public Class Form5
             ComboBox2.Text = ComboBox2.Items(0)
         Catch ex As Exception
             Statusford.Text = ex.Message
-            conn.CloseAsync()
+            conn.Close()
             GoTo ResizeGrids
         End Try
-        conn.CloseAsync()
+        conn.Close()
 ResizeGrids:
         DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
         DataGridView1.AutoResizeColumns()
@@ -100,11 +100,11 @@ ResizeGrids:
             Dim SQLtodell As String
             SQLtodell = ""
             conn = New MySqlConnection
-            conn.ConnectionString = "server=" + Form2.hostname.Text + ";Port=" + Form2.portid.Text + "; user id=" + Form2.hostuser.Text + "; password=" + Form2.ascentpass.Text + ";SslMode = none; database=" + Form2.databasename.Text + ""
+            conn.ConnectionString = "server=" + Form2.hostname.Text + ";Port=" + Form2.portid.Text + "; user id=" + Form2.hostuser.Text + "; password=" + Form2.ascentpass.Text + ";SslMode = Preferred; database=" + Form2.databasename.Text + ""
             Dim Query1 As String
             Query1 = "SELECT SqlToRemove FROM " + Form3.LoggingTable.Text + " WHERE ID = @id;"
             Try
-                conn.OpenAsync()
+                conn.Open()
                 command = New MySqlCommand(Query1, conn)
                 command.Parameters.AddWithValue("@id", ComboBox2.Text)
                 reader = command.ExecuteReader
@@ -113,40 +113,40 @@ ResizeGrids:
                 End While
             Catch ex As Exception
                 Statusford.Text = ex.Message
-                conn.CloseAsync()
+                conn.Close()
                 Exit Sub
             End Try
-            conn.CloseAsync()
+            conn.Close()
             'removing from sql server
             Dim Query2 As String
             Query2 = SQLtodell
             Try
-                conn.OpenAsync()
+                conn.Open()
                 Dim cmd As New MySqlCommand(Query2, conn)
                 cmd.ExecuteNonQuery()
                 cmd.Dispose()
                 Statusford.Text = "SET assigned to the ID : " + ComboBox2.Text + "  has been removed"
             Catch ex As Exception
                 Statusford.Text = ex.Message
-                conn.CloseAsync()
+                conn.Close()
                 Exit Sub
             End Try
-            conn.CloseAsync()
+            conn.Close()
             'removing from script list
             Dim Query As String
             Query = "DELETE FROM `" + Form3.LoggingTable.Text + "` WHERE (`ID`=@id)"
             Try
-                conn.OpenAsync()
+                conn.Open()
                 Dim cmd As New MySqlCommand(Query, conn)
                 cmd.Parameters.AddWithValue("@id", ComboBox2.Text)
                 cmd.ExecuteNonQuery()
                 cmd.Dispose()
             Catch ex As Exception
                 Statusford.Text = ex.Message
-                conn.CloseAsync()
+                conn.Close()
                 Exit Sub
             End Try
-            conn.CloseAsync()
+            conn.Close()
             Call Form5_Load(sender, e)
         Else
             Statusford.Text = "Please select a valid action."

@@ -37,7 +37,7 @@ Public Class Form6
         Dim dt As DataTable
         ' Connection settings are read from Form2 on every click, so later edits there take effect
         ' on the next search.
-        Dim ConnectionString As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = none; database=" & Form2.databasename.Text & ""
+        Dim ConnectionString As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & ""
         Dim MyConnexion As New MySqlConnection(ConnectionString)
 
         ' The name filter always applies; an empty name gives '%%', which matches every non-NULL
@@ -62,10 +62,11 @@ Public Class Form6
             da.Fill(dt)
             Form_Activate()
             DataGridView1.DataSource = dt
-            ' The apply button is enabled only once a search has filled the grid without error.
+            ' The apply button is enabled only while the last search has filled the grid without error.
             Button2.Enabled = True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Button2.Enabled = False
         End Try
 
         DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
@@ -107,15 +108,16 @@ Public Class Form6
         Form_Activate()
 
         conn = New MySqlConnection
-        Dim ConnectionString As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = none; database=" & Form2.databasename.Text & ""
+        Dim ConnectionString As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & ""
         conn.ConnectionString = ConnectionString
         Try
-            conn.OpenAsync()
+            conn.Open()
             Dim mysqlcomm As MySqlCommand = New MySqlCommand(myInsertquery, conn)
             mysqlcomm.ExecuteReader()
-            conn.CloseAsync()
+            conn.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            conn.Close()
             ' On failure the later steps are skipped, but the set name below is still set.
             GoTo StoppingPoint
         End Try
@@ -135,12 +137,13 @@ Public Class Form6
         Next
 
         Try
-            conn.OpenAsync()
+            conn.Open()
             command = New MySqlCommand(myInsertquery2, conn)
             reader = command.ExecuteReader()
-            conn.CloseAsync()
+            conn.Close()
         Catch myerror As Exception
             MsgBox(myerror.Message)
+            conn.Close()
             GoTo StoppingPoint
         End Try
 
@@ -154,14 +157,15 @@ Public Class Form6
             Next
         Next
         Try
-            conn.OpenAsync()
+            conn.Open()
             command = New MySqlCommand(fastupdate, conn)
             reader = command.ExecuteReader()
-            conn.CloseAsync()
+            conn.Close()
             ' Form1's Button3 is enabled only after this final step succeeds.
             Form1.Button3.Enabled = True
         Catch myerror As Exception
             MsgBox(myerror.Message)
+            conn.Close()
         End Try
 
 StoppingPoint:
@@ -174,7 +178,7 @@ StoppingPoint:
 
         Dim da As New MySqlDataAdapter
         Dim dt As DataTable
-        Dim ConnectionString As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = none; database=" & Form2.databasename.Text & ""
+        Dim ConnectionString As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & ""
         Dim MyConnexion As New MySqlConnection(ConnectionString)
 
 
@@ -190,6 +194,7 @@ StoppingPoint:
             Button2.Enabled = True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            Button2.Enabled = False
         End Try
 
         DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells

@@ -4,8 +4,11 @@ Public Class Form5Tests
         World.ResetWithTables()
         World.Execute("INSERT INTO custom_remover (Type, ItemStartID, VendorID, VendorIDSellingItems, DateCreated) VALUES " &
                       "(1, 201, 0, 0, '2026-01-01'), (2, 0, 1001, 0, '2026-01-02'), (3, 0, 0, 1001, '2026-01-03'), (3, 0, 0, 1002, '2026-01-04');")
+        MySqlConnection.ClearAllPools()
+        Dim encrypted = World.Dump("SHOW GLOBAL STATUS LIKE 'Ssl_accepts'")
         Dim form5 = Forms.Form5
         form5.Show()
+        Assert.NotEqual(encrypted, World.Dump("SHOW GLOBAL STATUS LIKE 'Ssl_accepts'"))
         Assert.Equal("201", World.Column(form5.DataGridView1, "ItemStartID"))
         Assert.Equal("1001", World.Column(form5.DataGridView2, "VendorID"))
         Assert.Equal("1001,1002", World.Column(form5.DataGridView3, "VendorIDSellingItems"))
