@@ -8,7 +8,7 @@ Partial Public Class Form3
     ''' share the item template's columns.
     ''' </summary>
     Private Sub TrinityItemTempTable_Click(sender As Object, e As EventArgs) Handles TrinityItemTempTable.Click
-        Form_Activate()
+        FillProgressBar()
         Dim dbConnection As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & ""
         conn = New MySqlConnection
         conn.ConnectionString = dbConnection
@@ -41,7 +41,7 @@ Partial Public Class Form3
     End Sub
 
     Private Sub Custom_basefullsetcreatortable_Click(sender As Object, e As EventArgs) Handles Custom_basefullsetcreatortable.Click
-        Form_Activate()
+        FillProgressBar()
         Dim dbConnection As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & ""
         conn = New MySqlConnection
         conn.ConnectionString = dbConnection
@@ -73,7 +73,7 @@ Partial Public Class Form3
     ''' run already copied.
     ''' </summary>
     Private Sub insertitemstobasetable_Click(sender As Object, e As EventArgs) Handles insertitemstobasetable.Click
-        Form_Activate()
+        FillProgressBar()
         Dim dbConnection As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & ""
         conn = New MySqlConnection
         conn.ConnectionString = dbConnection
@@ -93,12 +93,12 @@ Partial Public Class Form3
     ''' Starts the whole chain: logging table, then work table, then base table, then item insert.
     ''' </summary>
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Form_Activate()
+        FillProgressBar()
         custom_removertable_Click(sender, e)
     End Sub
 
     Private Sub custom_removertable_Click(sender As Object, e As EventArgs) Handles custom_removertable.Click
-        Form_Activate()
+        FillProgressBar()
         Dim dbConnection As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & ""
         conn = New MySqlConnection
         conn.ConnectionString = dbConnection
@@ -143,7 +143,7 @@ Partial Public Class Form3
         TrinityItemTempTable_Click(sender, e)
     End Sub
 
-    Private Sub Label10_TextChanged(sender As Object, e As EventArgs) Handles ExistsTablesLog.TextChanged
+    Private Sub ExistsTablesLog_TextChanged(sender As Object, e As EventArgs) Handles ExistsTablesLog.TextChanged
         ' Applies the same colouring whenever the message is set from elsewhere.
         If ExistsTablesLog.Text = "Table '" & LoggingTable.Text & "' already exists" Then
             Loggingtablen.ForeColor = Color.Lime

@@ -351,7 +351,7 @@ Partial Public Class Form3
     Friend WithEvents LoggingTable As TextBox
     Friend WithEvents custom_removertable As Button
 
-    Private Sub Form_Activate()
+    Private Sub FillProgressBar()
         ' Minimum and Maximum are set before Value because ProgressBar throws
         ' ArgumentOutOfRangeException when Value falls outside that range.
         ProgressBar1.Minimum = 0

@@ -60,7 +60,7 @@ Public Class Form6
 
         Try
             da.Fill(dt)
-            Form_Activate()
+            FillProgressBar()
             DataGridView1.DataSource = dt
             ' The apply button is enabled only while the last search has filled the grid without error.
             Button2.Enabled = True
@@ -88,7 +88,7 @@ Public Class Form6
     ''' <summary>
     ''' The bar follows only this counting loop, not any database work, and always ends at 100.
     ''' </summary>
-    Private Sub Form_Activate()
+    Private Sub FillProgressBar()
         ProgressBar1.Minimum() = 0
         ProgressBar1.Maximum() = 100
         ProgressBar1.Value = 0
@@ -105,7 +105,7 @@ Public Class Form6
 
         ' The work table is emptied first so it holds only the chosen items.
         Dim myInsertquery = "DELETE FROM " & Form3.WorkTableName.Text & ";"
-        Form_Activate()
+        FillProgressBar()
 
         conn = New MySqlConnection
         Dim ConnectionString As String = "server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & ""
@@ -189,7 +189,7 @@ StoppingPoint:
 
         Try
             da.Fill(dt)
-            Form_Activate()
+            FillProgressBar()
             DataGridView1.DataSource = dt
             Button2.Enabled = True
         Catch ex As Exception
