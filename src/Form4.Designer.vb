@@ -42,7 +42,7 @@ Partial Class Form4
         Me.fullsetstart = New System.Windows.Forms.TextBox()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me.entryaccessofries = New System.Windows.Forms.TextBox()
+        Me.entryaccessories = New System.Windows.Forms.TextBox()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.entryweapons = New System.Windows.Forms.TextBox()
@@ -236,13 +236,13 @@ Partial Class Form4
         Me.Label6.TabIndex = 71
         Me.Label6.Text = "NPC Name :"
         '
-        'entryaccessofries
+        'entryaccessories
         '
-        Me.entryaccessofries.Location = New System.Drawing.Point(122, 113)
-        Me.entryaccessofries.Name = "entryaccessofries"
-        Me.entryaccessofries.Size = New System.Drawing.Size(108, 20)
-        Me.entryaccessofries.TabIndex = 60
-        Me.entryaccessofries.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.entryaccessories.Location = New System.Drawing.Point(122, 113)
+        Me.entryaccessories.Name = "entryaccessories"
+        Me.entryaccessories.Size = New System.Drawing.Size(108, 20)
+        Me.entryaccessories.TabIndex = 60
+        Me.entryaccessories.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label5
         '
@@ -524,7 +524,7 @@ Partial Class Form4
         Me.Controls.Add(Me.nameoffset)
         Me.Controls.Add(Me.nameset)
         Me.Controls.Add(Me.Label6)
-        Me.Controls.Add(Me.entryaccessofries)
+        Me.Controls.Add(Me.entryaccessories)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.entryweapons)
@@ -578,7 +578,7 @@ Partial Class Form4
     Friend WithEvents nameoffset As TextBox
     Friend WithEvents nameset As TextBox
     Friend WithEvents Label6 As Label
-    Friend WithEvents entryaccessofries As TextBox
+    Friend WithEvents entryaccessories As TextBox
     Friend WithEvents Label5 As Label
     Friend WithEvents Label4 As Label
     Friend WithEvents entryweapons As TextBox

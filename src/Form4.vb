@@ -85,7 +85,7 @@ Public Class Form4
             Dim MyReader4 As MySqlDataReader
             MyReader4 = myCommand4.ExecuteReader()
             Do While (MyReader4.Read())
-                entryaccessofries.Text = MyReader4("MAX(entry)+4")
+                entryaccessories.Text = MyReader4("MAX(entry)+4")
             Loop
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -104,7 +104,7 @@ CloseConnection:
         ' This array and entries are paired by position through index, in the order set, off-set,
         ' weapons, accessories. Any reordering must change both.
         Dim cmds() As String = {sql, sql1, sql2, sql3}
-        Dim entries() As String = {entryset.Text, entryoffset.Text, entryweapons.Text, entryaccessofries.Text}
+        Dim entries() As String = {entryset.Text, entryoffset.Text, entryweapons.Text, entryaccessories.Text}
         Dim index As Integer = 0
 
         Using con As New MySqlConnection("server=" & Form2.hostname.Text & ";Port=" & Form2.portid.Text & "; user id=" & Form2.hostuser.Text & "; password=" & Form2.ascentpass.Text & ";SslMode = Preferred; database=" & Form2.databasename.Text & "")
@@ -232,7 +232,7 @@ CloseConnection:
         Try
             conn.Open()
             command = New MySqlCommand(sql7, conn)
-            command.Parameters.AddWithValue("@entry", entryaccessofries.Text)
+            command.Parameters.AddWithValue("@entry", entryaccessories.Text)
             command.Parameters.AddWithValue("@modelid1", MorphAccessories.Text)
             command.Parameters.AddWithValue("@name", nameaccessories.Text)
             command.Parameters.AddWithValue("@subname", Subnameall.Text)
@@ -263,7 +263,7 @@ CloseConnection:
         Dim sqlToRemove8 As String = "DELETE FROM " + Form3.Creature_template.Text + " WHERE entry = '" + MySqlHelper.EscapeString(entryset.Text) + "' AND name LIKE '%" + MySqlHelper.EscapeString(nameset.Text) + "%' AND subname LIKE '%" + MySqlHelper.EscapeString(Subnameall.Text) + "%' AND minlevel = '" + MySqlHelper.EscapeString(MinLevelCreature.Text) + "' AND maxlevel = '" + MySqlHelper.EscapeString(MaxLevelCreature.Text) + "';"
         Dim sqlToRemove9 As String = "DELETE FROM " + Form3.Creature_template.Text + " WHERE entry = '" + MySqlHelper.EscapeString(entryoffset.Text) + "' AND name LIKE '%" + MySqlHelper.EscapeString(nameoffset.Text) + "%' AND subname LIKE '%" + MySqlHelper.EscapeString(Subnameall.Text) + "%' AND minlevel = '" + MySqlHelper.EscapeString(MinLevelCreature.Text) + "' AND maxlevel = '" + MySqlHelper.EscapeString(MaxLevelCreature.Text) + "';"
         Dim sqlToRemove10 As String = "DELETE FROM " + Form3.Creature_template.Text + " WHERE entry = '" + MySqlHelper.EscapeString(entryweapons.Text) + "' AND name LIKE '%" + MySqlHelper.EscapeString(nameweapons.Text) + "%' AND subname LIKE '%" + MySqlHelper.EscapeString(Subnameall.Text) + "%' AND minlevel = '" + MySqlHelper.EscapeString(MinLevelCreature.Text) + "' AND maxlevel = '" + MySqlHelper.EscapeString(MaxLevelCreature.Text) + "';"
-        Dim sqlToRemove11 As String = "DELETE FROM " + Form3.Creature_template.Text + " WHERE entry = '" + MySqlHelper.EscapeString(entryaccessofries.Text) + "' AND name LIKE '%" + MySqlHelper.EscapeString(nameaccessories.Text) + "%' AND subname LIKE '%" + MySqlHelper.EscapeString(Subnameall.Text) + "%' AND minlevel = '" + MySqlHelper.EscapeString(MinLevelCreature.Text) + "' AND maxlevel = '" + MySqlHelper.EscapeString(MaxLevelCreature.Text) + "';"
+        Dim sqlToRemove11 As String = "DELETE FROM " + Form3.Creature_template.Text + " WHERE entry = '" + MySqlHelper.EscapeString(entryaccessories.Text) + "' AND name LIKE '%" + MySqlHelper.EscapeString(nameaccessories.Text) + "%' AND subname LIKE '%" + MySqlHelper.EscapeString(Subnameall.Text) + "%' AND minlevel = '" + MySqlHelper.EscapeString(MinLevelCreature.Text) + "' AND maxlevel = '" + MySqlHelper.EscapeString(MaxLevelCreature.Text) + "';"
         ' Type '2' marks vendor-creation rows. Button1_Click writes Type '3' with the
         ' VendorIDSellingItems columns instead.
         sqllogQuery8 = "INSERT INTO " + Form3.LoggingTable.Text + " (Type, VendorID, VendorName, SqlToRemove, DateCreated, Comment) VALUES ('2', @vendorid, @vendorname, @sqltoremove, @datecreated, @comment);"
@@ -318,7 +318,7 @@ CloseConnection:
         Try
             conn.Open()
             Dim command11 As New MySqlCommand(sqllogQuery11, conn)
-            command11.Parameters.AddWithValue("@vendorid", entryaccessofries.Text)
+            command11.Parameters.AddWithValue("@vendorid", entryaccessories.Text)
             command11.Parameters.AddWithValue("@vendorname", nameaccessories.Text)
             command11.Parameters.AddWithValue("@sqltoremove", sqlToRemove11)
             command11.Parameters.AddWithValue("@datecreated", date1)
@@ -441,7 +441,7 @@ ExitFor:
         Try
             conn.Open()
             command = New MySqlCommand(sql11, conn)
-            command.Parameters.AddWithValue("@entry", entryaccessofries.Text)
+            command.Parameters.AddWithValue("@entry", entryaccessories.Text)
             command.Parameters.AddWithValue("@extendedcost", ExtendedCostAccessories.Text)
             command.Parameters.AddWithValue("@itemlevel", itemlevelreq.Text)
             command.Parameters.AddWithValue("@startentry", fullsetstart.Text)
@@ -470,7 +470,7 @@ ExitFor:
         Dim sqlToRemove As String = "DELETE FROM " + Form3.npc_vendor.Text + " WHERE entry = '" + MySqlHelper.EscapeString(entryset.Text) + "';"
         Dim sqlToRemove1 As String = "DELETE FROM " + Form3.npc_vendor.Text + " WHERE entry = '" + MySqlHelper.EscapeString(entryoffset.Text) + "';"
         Dim sqlToRemove2 As String = "DELETE FROM " + Form3.npc_vendor.Text + " WHERE entry = '" + MySqlHelper.EscapeString(entryweapons.Text) + "';"
-        Dim sqlToRemove3 As String = "DELETE FROM " + Form3.npc_vendor.Text + " WHERE entry = '" + MySqlHelper.EscapeString(entryaccessofries.Text) + "';"
+        Dim sqlToRemove3 As String = "DELETE FROM " + Form3.npc_vendor.Text + " WHERE entry = '" + MySqlHelper.EscapeString(entryaccessories.Text) + "';"
         sqllogQuery = "INSERT INTO " + Form3.LoggingTable.Text + " (Type, VendorIDSellingItems, VendorNameSellingItems, SqlToRemove, DateCreated, Comment) VALUES ('3', @vendorid, @vendorname, @sqltoremove, @datecreated, @comment);"
         sqllogQuery1 = "INSERT INTO " + Form3.LoggingTable.Text + " (Type, VendorIDSellingItems, VendorNameSellingItems, SqlToRemove, DateCreated, Comment) VALUES ('3', @vendorid, @vendorname, @sqltoremove, @datecreated, @comment);"
         sqllogQuery2 = "INSERT INTO " + Form3.LoggingTable.Text + " (Type, VendorIDSellingItems, VendorNameSellingItems, SqlToRemove, DateCreated, Comment) VALUES ('3', @vendorid, @vendorname, @sqltoremove, @datecreated, @comment);"
@@ -527,11 +527,11 @@ ExitFor:
         Try
             conn.Open()
             Dim command3 As New MySqlCommand(sqllogQuery3, conn)
-            command3.Parameters.AddWithValue("@vendorid", entryaccessofries.Text)
+            command3.Parameters.AddWithValue("@vendorid", entryaccessories.Text)
             command3.Parameters.AddWithValue("@vendorname", nameaccessories.Text)
             command3.Parameters.AddWithValue("@sqltoremove", sqlToRemove3)
             command3.Parameters.AddWithValue("@datecreated", date1)
-            command3.Parameters.AddWithValue("@comment", " VendorID : " & entryaccessofries.Text & " Vendor Name : " & nameaccessories.Text & " ItemStart entry selled : " & fullsetstart.Text & " ItemEnd entry selled : " & fullsetend.Text)
+            command3.Parameters.AddWithValue("@comment", " VendorID : " & entryaccessories.Text & " Vendor Name : " & nameaccessories.Text & " ItemStart entry selled : " & fullsetstart.Text & " ItemEnd entry selled : " & fullsetend.Text)
             command3.ExecuteNonQuery()
             command3.Dispose()
         Catch myException As Exception

@@ -10,7 +10,7 @@ Public Class Form4Tests
         form1.RequiredLevelForItems.Text = "85"
         Dim form4 = Forms.Form4
         form4.Show()
-        Assert.Equal({"1001", "1002", "1003", "1004"}, {form4.entryset.Text, form4.entryoffset.Text, form4.entryweapons.Text, form4.entryaccessofries.Text})
+        Assert.Equal({"1001", "1002", "1003", "1004"}, {form4.entryset.Text, form4.entryoffset.Text, form4.entryweapons.Text, form4.entryaccessories.Text})
         Assert.Equal({"201", "206", "226", "85", "85"}, {form4.fullsetstart.Text, form4.fullsetend.Text, form4.itemlevelreq.Text, form4.MinLevelCreature.Text, form4.MaxLevelCreature.Text})
     End Sub
 
