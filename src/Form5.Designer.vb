@@ -35,7 +35,7 @@ Partial Class Form5
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me.Statusford = New System.Windows.Forms.Label()
+        Me.StatusLabel = New System.Windows.Forms.Label()
         Me.Button2 = New System.Windows.Forms.Button()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -160,12 +160,12 @@ Partial Class Form5
         Me.Label6.TabIndex = 12
         Me.Label6.Text = "Status :"
         '
-        'Statusford
+        'StatusLabel
         '
-        Me.Statusford.Location = New System.Drawing.Point(90, 12)
-        Me.Statusford.Name = "Statusford"
-        Me.Statusford.Size = New System.Drawing.Size(324, 51)
-        Me.Statusford.TabIndex = 13
+        Me.StatusLabel.Location = New System.Drawing.Point(90, 12)
+        Me.StatusLabel.Name = "StatusLabel"
+        Me.StatusLabel.Size = New System.Drawing.Size(324, 51)
+        Me.StatusLabel.TabIndex = 13
         '
         'Button2
         '
@@ -183,7 +183,7 @@ Partial Class Form5
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(1107, 758)
         Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Statusford)
+        Me.Controls.Add(Me.StatusLabel)
         Me.Controls.Add(Me.Label6)
         Me.Controls.Add(Me.Label5)
         Me.Controls.Add(Me.Label4)
@@ -222,6 +222,6 @@ Partial Class Form5
     Friend WithEvents Label4 As Label
     Friend WithEvents Label5 As Label
     Friend WithEvents Label6 As Label
-    Friend WithEvents Statusford As Label
+    Friend WithEvents StatusLabel As Label
     Friend WithEvents Button2 As Button
 End Class

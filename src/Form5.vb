@@ -26,7 +26,7 @@ Public Class Form5
             myadapter.Fill(sdtbl)
             DataGridView1.DataSource = sdtbl
         Catch ex As Exception
-            Statusford.Text = ex.Message
+            StatusLabel.Text = ex.Message
             myconn.Close()
             GoTo ResizeGrids
         End Try
@@ -38,7 +38,7 @@ Public Class Form5
             myadapter2.Fill(sdtbl2)
             DataGridView2.DataSource = sdtbl2
         Catch ex As Exception
-            Statusford.Text = ex.Message
+            StatusLabel.Text = ex.Message
             myconn.Close()
             GoTo ResizeGrids
         End Try
@@ -50,7 +50,7 @@ Public Class Form5
             myadapter3.Fill(sdtbl3)
             DataGridView3.DataSource = sdtbl3
         Catch ex As Exception
-            Statusford.Text = ex.Message
+            StatusLabel.Text = ex.Message
             myconn.Close()
             GoTo ResizeGrids
         End Try
@@ -68,7 +68,7 @@ Public Class Form5
             End While
             ComboBox2.Text = ComboBox2.Items(0)
         Catch ex As Exception
-            Statusford.Text = ex.Message
+            StatusLabel.Text = ex.Message
             conn.Close()
             GoTo ResizeGrids
         End Try
@@ -92,13 +92,13 @@ ResizeGrids:
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         If ComboBox2.Text = "" Then
-            Statusford.Text = "Empty ID"
+            StatusLabel.Text = "Empty ID"
             Exit Sub
         End If
         If ComboBox1.Text = "Delete Selected ID" Then
             'Delete on sql server 
-            Dim SQLtodell As String
-            SQLtodell = ""
+            Dim sqlToRemove As String
+            sqlToRemove = ""
             conn = New MySqlConnection
             conn.ConnectionString = "server=" + Form2.hostname.Text + ";Port=" + Form2.portid.Text + "; user id=" + Form2.hostuser.Text + "; password=" + Form2.ascentpass.Text + ";SslMode = Preferred; database=" + Form2.databasename.Text + ""
             Dim Query1 As String
@@ -109,25 +109,23 @@ ResizeGrids:
                 command.Parameters.AddWithValue("@id", ComboBox2.Text)
                 reader = command.ExecuteReader
                 While reader.Read
-                    SQLtodell = reader.GetString("SqlToRemove")
+                    sqlToRemove = reader.GetString("SqlToRemove")
                 End While
             Catch ex As Exception
-                Statusford.Text = ex.Message
+                StatusLabel.Text = ex.Message
                 conn.Close()
                 Exit Sub
             End Try
             conn.Close()
             'removing from sql server
-            Dim Query2 As String
-            Query2 = SQLtodell
             Try
                 conn.Open()
-                Dim cmd As New MySqlCommand(Query2, conn)
+                Dim cmd As New MySqlCommand(sqlToRemove, conn)
                 cmd.ExecuteNonQuery()
                 cmd.Dispose()
-                Statusford.Text = "SET assigned to the ID : " + ComboBox2.Text + "  has been removed"
+                StatusLabel.Text = "SET assigned to the ID : " + ComboBox2.Text + "  has been removed"
             Catch ex As Exception
-                Statusford.Text = ex.Message
+                StatusLabel.Text = ex.Message
                 conn.Close()
                 Exit Sub
             End Try
@@ -142,14 +140,14 @@ ResizeGrids:
                 cmd.ExecuteNonQuery()
                 cmd.Dispose()
             Catch ex As Exception
-                Statusford.Text = ex.Message
+                StatusLabel.Text = ex.Message
                 conn.Close()
                 Exit Sub
             End Try
             conn.Close()
             Call Form5_Load(sender, e)
         Else
-            Statusford.Text = "Please select a valid action."
+            StatusLabel.Text = "Please select a valid action."
             Exit Sub
         End If
     End Sub

@@ -21,13 +21,13 @@ Public Class Form5Tests
         Dim form5 = Forms.Form5
         form5.Show()
         form5.Button1.PerformClick()
-        Assert.Equal("Empty ID", form5.Statusford.Text)
+        Assert.Equal("Empty ID", form5.StatusLabel.Text)
 
         World.Execute("INSERT INTO custom_remover (Type, SqlToRemove) VALUES (2, 'DELETE FROM creature_template;');")
         form5.Button2.PerformClick()
         form5.ComboBox1.SelectedIndex = 1
         form5.Button1.PerformClick()
-        Assert.Equal("Please select a valid action.", form5.Statusford.Text)
+        Assert.Equal("Please select a valid action.", form5.StatusLabel.Text)
         Assert.Equal("1000", World.Dump("SELECT entry FROM creature_template"))
         Assert.Equal("1", World.Dump("SELECT ID FROM custom_remover"))
     End Sub
