@@ -89,8 +89,8 @@ Public Class Form6
     ''' The bar follows only this counting loop, not any database work, and always ends at 100.
     ''' </summary>
     Private Sub FillProgressBar()
-        ProgressBar1.Minimum() = 0
-        ProgressBar1.Maximum() = 100
+        ProgressBar1.Minimum = 0
+        ProgressBar1.Maximum = 100
         ProgressBar1.Value = 0
         ProgressBar1.Enabled = True
         For i As Integer = 0 To 100
@@ -129,9 +129,9 @@ Public Class Form6
         ' REPLACE INTO copies every row the last search returned; a row whose key is already
         ' present is replaced.
         Dim myInsertquery2 = "REPLACE INTO " & Form3.WorkTableName.Text & " " & queryresult & ";"
-        For Each MyStringsext As String In myInsertquery2
-            ProgressBar1.Maximum = MyStringsext.Count()
-            For i = 0 To MyStringsext.Count() - 1
+        For Each sq As String In myInsertquery2
+            ProgressBar1.Maximum = sq.Count()
+            For i = 0 To sq.Count() - 1
                 ProgressBar1.Value = i + 1
             Next
         Next
@@ -150,9 +150,9 @@ Public Class Form6
 
         ' Gives every row in the work table the description 'A1Z9'.
         Dim fastupdate = "UPDATE " & Form3.WorkTableName.Text & " SET description = 'A1Z9';"
-        For Each MyStringsext As String In fastupdate
-            ProgressBar1.Maximum = MyStringsext.Count()
-            For i = 0 To MyStringsext.Count() - 1
+        For Each sq As String In fastupdate
+            ProgressBar1.Maximum = sq.Count()
+            For i = 0 To sq.Count() - 1
                 ProgressBar1.Value = i + 1
             Next
         Next
