@@ -2,9 +2,9 @@ Imports MySql.Data
 Imports MySql.Data.MySqlClient
 
 Public Class Form5
-    Private queryresult As String
-    Private queryresult2 As String
-    Private queryresult3 As String
+    Private itemsQuery As String
+    Private vendorsQuery As String
+    Private vendorItemsQuery As String
     Private conn As MySqlConnection
     Private command As MySqlCommand
     Private reader As MySqlDataReader
@@ -19,8 +19,8 @@ Public Class Form5
         connstr = "server=" + Form2.hostname.Text + ";Port=" + Form2.portid.Text + "; user id=" + Form2.hostuser.Text + "; password=" + Form2.ascentpass.Text + ";SslMode = Preferred; database=" + Form2.databasename.Text + ""
         Dim myconn As MySqlConnection
         myconn = New MySqlConnection(connstr)
-        queryresult = "SELECT ID, DateCreated, ItemStartID, ItemEndID, ItemsName, ItemsLevel, ItemsDescription, Comment FROM " + Form3.LoggingTable.Text + " where type = 1 ORDER BY DateCreated;"
-        Dim myadapter As New MySqlDataAdapter(queryresult, myconn)
+        itemsQuery = "SELECT ID, DateCreated, ItemStartID, ItemEndID, ItemsName, ItemsLevel, ItemsDescription, Comment FROM " + Form3.LoggingTable.Text + " where type = 1 ORDER BY DateCreated;"
+        Dim myadapter As New MySqlDataAdapter(itemsQuery, myconn)
         Dim sdtbl As New DataTable
         Try
             myadapter.Fill(sdtbl)
@@ -31,8 +31,8 @@ Public Class Form5
             GoTo ResizeGrids
         End Try
         'showing vendors logged
-        queryresult2 = "SELECT ID, DateCreated, VendorID, VendorName, Comment FROM " + Form3.LoggingTable.Text + " where type = 2 ORDER BY DateCreated;"
-        Dim myadapter2 As New MySqlDataAdapter(queryresult2, myconn)
+        vendorsQuery = "SELECT ID, DateCreated, VendorID, VendorName, Comment FROM " + Form3.LoggingTable.Text + " where type = 2 ORDER BY DateCreated;"
+        Dim myadapter2 As New MySqlDataAdapter(vendorsQuery, myconn)
         Dim sdtbl2 As New DataTable
         Try
             myadapter2.Fill(sdtbl2)
@@ -43,8 +43,8 @@ Public Class Form5
             GoTo ResizeGrids
         End Try
         'showing items in vendors logged
-        queryresult3 = "SELECT ID, DateCreated, VendorIDSellingItems, VendorNameSellingItems, Comment FROM " + Form3.LoggingTable.Text + " where type = 3 ORDER BY DateCreated;"
-        Dim myadapter3 As New MySqlDataAdapter(queryresult3, myconn)
+        vendorItemsQuery = "SELECT ID, DateCreated, VendorIDSellingItems, VendorNameSellingItems, Comment FROM " + Form3.LoggingTable.Text + " where type = 3 ORDER BY DateCreated;"
+        Dim myadapter3 As New MySqlDataAdapter(vendorItemsQuery, myconn)
         Dim sdtbl3 As New DataTable
         Try
             myadapter3.Fill(sdtbl3)

@@ -26,7 +26,7 @@ Public Class Form6
     ''' Holds the last SELECT from either search button; the apply button reuses it to fill the work
     ''' table.
     ''' </summary>
-    Private queryresult As String
+    Private searchQuery As String
     Private conn As MySqlConnection
     Dim command As MySqlCommand
     Dim reader As MySqlDataReader
@@ -54,8 +54,8 @@ Public Class Form6
         ' BETWEEN includes both ends: 100 and 200 also return entries 100 and 200.
         If CheckBox4.Checked = True Then thissearchentry = "And entry BETWEEN '" & MySqlHelper.EscapeString(searchentrystart.Text) & "' AND '" & MySqlHelper.EscapeString(searchentryend.Text) & "'" Else thissearchentry = ""
 
-        queryresult = "SELECT * FROM " & Form3.item_templateofficial.Text & " where " & thissearchname & thissearchitemlevel & thissearchdescription & thissearchentry & ";"
-        da = New MySqlDataAdapter(queryresult, MyConnexion)
+        searchQuery = "SELECT * FROM " & Form3.item_templateofficial.Text & " where " & thissearchname & thissearchitemlevel & thissearchdescription & thissearchentry & ";"
+        da = New MySqlDataAdapter(searchQuery, MyConnexion)
         dt = New DataTable
 
         Try
@@ -104,7 +104,7 @@ Public Class Form6
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
         ' The work table is emptied first so it holds only the chosen items.
-        Dim myInsertquery = "DELETE FROM " & Form3.WorkTableName.Text & ";"
+        Dim myDeletequery = "DELETE FROM " & Form3.WorkTableName.Text & ";"
         FillProgressBar()
 
         conn = New MySqlConnection
@@ -112,7 +112,7 @@ Public Class Form6
         conn.ConnectionString = ConnectionString
         Try
             conn.Open()
-            Dim mysqlcomm As MySqlCommand = New MySqlCommand(myInsertquery, conn)
+            Dim mysqlcomm As MySqlCommand = New MySqlCommand(myDeletequery, conn)
             mysqlcomm.ExecuteReader()
             conn.Close()
         Catch ex As Exception
@@ -128,7 +128,7 @@ Public Class Form6
 
         ' REPLACE INTO copies every row the last search returned; a row whose key is already
         ' present is replaced.
-        Dim myInsertquery2 = "REPLACE INTO " & Form3.WorkTableName.Text & " " & queryresult & ";"
+        Dim myInsertquery2 = "REPLACE INTO " & Form3.WorkTableName.Text & " " & searchQuery & ";"
         For Each sq As String In myInsertquery2
             ProgressBar1.Maximum = sq.Count()
             For i = 0 To sq.Count() - 1
@@ -183,8 +183,8 @@ StoppingPoint:
 
 
         ' The typed text is run as the whole query and kept for the apply button.
-        queryresult = ownsqlselect.Text
-        da = New MySqlDataAdapter(queryresult, MyConnexion)
+        searchQuery = ownsqlselect.Text
+        da = New MySqlDataAdapter(searchQuery, MyConnexion)
         dt = New DataTable
 
         Try
